@@ -116,7 +116,7 @@ Partial Public Class ucRemittance
             Dim Err_ As New PairCollection(Of String, String)
             ErrCode = "M18"
             ErrorString = "받으실 분 성명 정보를 입력 하십시오."
-            ErrCtrlName = "txtBeneName"
+            ErrCtrlName = "txtBeneName1"
             Err_.Add(System.Enum.GetName(GetType(CInputType.Error_list_Item), CInputType.Error_list_Item.ErrorCode), ErrCode)
             Err_.Add(System.Enum.GetName(GetType(CInputType.Error_list_Item), CInputType.Error_list_Item.Errorstring), ErrorString)
             Err_.Add(System.Enum.GetName(GetType(CInputType.Error_list_Item), CInputType.Error_list_Item.ErrCtrlName), ErrCtrlName)

@@ -421,11 +421,10 @@ Partial Public Class ucRemittance
             e.Handled = True
         Else
             ' With Option Strict Off, the Text > 0 test converts the box's text to a number. Once
-            ' this box already holds a positive amount, every further digit key is swallowed and
-            ' the won amount box is emptied.
+            ' this box already holds a positive amount, each further digit empties the won amount
+            ' box.
             If CType(sender, TextBox).Text.Length > 0 AndAlso CType(sender, TextBox).Text > 0 Then
                 curWonAmount.Text = ""
-                e.Handled = True
             End If
         End If
     End Sub
@@ -436,10 +435,9 @@ Partial Public Class ucRemittance
             e.Handled = True
         Else
             ' Same rule as curExAmount_KeyPress with the roles swapped. A positive value here
-            ' blocks further digits and empties the foreign amount box.
+            ' empties the foreign amount box.
             If CType(sender, TextBox).Text.Length > 0 AndAlso CType(sender, TextBox).Text > 0 Then
                 curExAmount.Text = ""
-                e.Handled = True
             End If
         End If
     End Sub

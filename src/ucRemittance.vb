@@ -64,6 +64,30 @@ Partial Public Class ucRemittance
     Public WithEvents Label30 As System.Windows.Forms.Label
 
     ''' <summary>
+    ''' MetaControl.xml과 TemplatePreview.xml에 이 양식이 올라 있는 이름
+    ''' </summary>
+    Public _FormName As String = "ucRemittance"
+    ''' <summary>
+    ''' 양식 버전 (yyMMddN)
+    ''' </summary>
+    Public _Version As String = "1905071"
+    Public DataFilePath As String = ""
+    Public MyDefineCheckList As Hashtable
+    Public XmlLoadProcesser As New CXmlLoadProcessor01
+    Public listCurrency As PairCollection(Of String, PairCollection(Of String, String))
+    Public listCurrency1 As PairCollection(Of String, PairCollection(Of String, String))
+
+    ''' <summary>
+    ''' 열기 대화상자가 시작하는 폴더: 문서가 저장된 폴더
+    ''' </summary>
+    Public ReadOnly Property OpenFolderPath As String
+        Get
+            If Path.IsPathRooted(DataFilePath) Then Return Path.GetDirectoryName(DataFilePath)
+            Return ""
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Returns Nothing when the control is not hosted in a frmUserInterfaceForm, so callers must
     ''' handle a missing CustInfo.
     ''' </summary>
