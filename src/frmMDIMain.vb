@@ -41,6 +41,7 @@ Public Class frmMDIMain
             Dim remittance As ucRemittance = OpenRemittanceWindow()
             If remittance.LoadXMLData(dialog.FileName) Is Nothing Then
                 CType(remittance.ParentForm, frmUserInterfaceForm).CloseWithoutQuestion()
+                remittance.ParentForm.Close()
                 Return
             End If
             remittance.ClearDataFileName(dialog.FileName)

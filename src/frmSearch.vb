@@ -120,9 +120,9 @@ ErrorHandle:
 
         Dim ReasonDlg As New CDlgSubSeach(sPayReason)
 
-        ' SelectText is used only when the sub-dialog returns OK. On any other result the box
-        ' keeps its text and this dialog stays open.
-        If ReasonDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        ' SelectText is used only when the sub-dialog returns OK with a row chosen. Otherwise the
+        ' box keeps its text and this dialog stays open.
+        If ReasonDlg.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Not IsNothing(ReasonDlg.SelectText) Then
             If frmMain.Controls.Find("txtPayReason", True).Length > 0 Then
                 DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Enabled = True
                 DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Text = ReasonDlg.SelectText

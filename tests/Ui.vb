@@ -69,30 +69,34 @@ Public Module Ui
     Public Function Answering(ByVal action As Action, ParamArray answers As Object()) As List(Of String)
         Dim messages As New List(Of String)
         Dim pending As New Queue(Of Object)(answers)
-        Dim answered As New HashSet(Of Form)
+        Dim lastAnswered As Form = Nothing
         Using timer As New Timer With {.Interval = 150}
             AddHandler timer.Tick,
                 Sub()
-                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso Not answered.Contains(f))
-                    If dialog Is Nothing OrElse pending.Count = 0 Then Return
-                    answered.Add(dialog)
+                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                    If dialog Is Nothing OrElse dialog Is lastAnswered OrElse pending.Count = 0 Then Return
+                    lastAnswered = dialog
                     Dim answer As Object = pending.Dequeue()
                     Dim messageText As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     If messageText IsNot Nothing Then messages.Add(CStr(messageText.GetValue(dialog)))
-                    If TypeOf answer Is Action(Of Form) Then
-                        CType(answer, Action(Of Form))(dialog)
-                        Return
-                    End If
-                    Dim text As String = CStr(answer)
-                    If text.Contains("/") Then
-                        FindAll(Of ComboBox)(dialog).First(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle = ComboBoxStyle.DropDown).Text = text
-                        text = If(dialog.Text = "Save As", "Save", "Open")
-                    End If
-                    FindAll(Of Button)(dialog).First(Function(b) b.Text = text).PerformClick()
+                    dialog.BeginInvoke(New MethodInvoker(Sub() AnswerDialog(dialog, answer)))
                 End Sub
             timer.Start()
             action()
         End Using
         Return messages
     End Function
+
+    Private Sub AnswerDialog(ByVal dialog As Form, ByVal answer As Object)
+        If TypeOf answer Is Action(Of Form) Then
+            CType(answer, Action(Of Form)).Invoke(dialog)
+            Return
+        End If
+        Dim text As String = CStr(answer)
+        If text.Contains("/") Then
+            FindAll(Of ComboBox)(dialog).First(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle = ComboBoxStyle.DropDown).Text = text
+            text = If(dialog.Text = "Save As", "Save", "Open")
+        End If
+        FindAll(Of Button)(dialog).First(Function(b) b.Text = text).PerformClick()
+    End Sub
 End Module

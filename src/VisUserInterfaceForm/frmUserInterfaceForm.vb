@@ -20,9 +20,10 @@ Namespace VisUserInterfaceForm
         Public SaveDir As String = ""
         Public tsslBottom As New ToolStripStatusLabel
         Public ucFooter As New ucFooter
-        Private WithEvents tsMain As New ToolStrip
+        Private tsMain As New ToolStrip
         Private ReadOnly formControl As UserControl
         Private closeWithoutAsking As Boolean = False
+        Private showing As Boolean = False
 
         Public Sub New(ByVal hostedControl As UserControl)
             formControl = hostedControl
@@ -37,7 +38,7 @@ Namespace VisUserInterfaceForm
                                           New String() {"tsbErrorCheck", "오류검증"}, New String() {"tsbPreview", "미리보기"},
                                           New String() {"tsbPrint", "인쇄"}, New String() {"tsbClose", "닫기"}}
             For Each button In buttons
-                tsMain.Items.Add(New ToolStripButton(button(1)) With {.Name = button(0)})
+                tsMain.Items.Add(New ToolStripButton(button(1), Nothing, AddressOf ToolButton_Click) With {.Name = button(0)})
             Next
             Controls.Add(body)
             Controls.Add(ucFooter)
@@ -50,10 +51,10 @@ Namespace VisUserInterfaceForm
             tsslBottom.Text = ThisApplicationInfo.Name
         End Sub
 
-        Private Sub tsMain_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles tsMain.ItemClicked
+        Private Sub ToolButton_Click(ByVal sender As Object, ByVal e As EventArgs)
             Dim toolBar As ITopToolBar = CType(formControl, ITopToolBar)
             Dim standard As IUIFormStandard = CType(formControl, IUIFormStandard)
-            Select Case e.ClickedItem.Name
+            Select Case CType(sender, ToolStripItem).Name
                 Case "tsbOpen" : toolBar.OnOpen()
                 Case "tsbSave" : standard.OnSave()
                 Case "tsbClear" : standard.OnClear()
@@ -67,14 +68,25 @@ Namespace VisUserInterfaceForm
         End Sub
 
         ''' <summary>
-        ''' 묻지 않고 창을 닫는다.
+        ''' 이후의 닫기는 묻지 않는다.
         ''' </summary>
         Public Sub CloseWithoutQuestion()
             closeWithoutAsking = True
-            Close()
+        End Sub
+
+        Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+            showing = True
+            MyBase.SetVisibleCore(value)
+            showing = False
         End Sub
 
         Private Sub frmUserInterfaceForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+            ' A form that closes its window while it loads (the window is still being shown) is closed right after the showing.
+            If showing Then
+                e.Cancel = True
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+                Return
+            End If
             If closeWithoutAsking Then Return
             If MessageBox.Show("양식을 닫으시겠습니까?", "확인", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then e.Cancel = True
         End Sub
