@@ -144,10 +144,11 @@ Partial Public Class ucRemittance
         ' The default button is No, so pressing Enter keeps the document; only an explicit Yes
         ' clears it.
         If MessageBox.Show("문서를 초기화 하시겠습니까?", "확인", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then Return ReturnedValue
-        ' Items are disabled before the controls are reset.
-        ALLItem_Enable(False)
         Dim MyTopForm As Form = Me.ParentForm
         InitalizeFormControls()
+        ' Items are disabled after the controls are reset, since InitalizeFormControls enables
+        ' every control.
+        ALLItem_Enable(False)
         ' A non-empty SaveDir becomes the data path; otherwise the path is built from the title
         ' plus the save extension.
         If Not String.IsNullOrEmpty(CType(MyTopForm, frmUserInterfaceForm).SaveDir) Then
