@@ -29,6 +29,7 @@ Public Class StartTests
         Assert.Contains("해당 버전의 템플릿이 존재하지 않습니다.", Answering(Sub() closing.Show(), "OK").Single())
         Application.DoEvents()
         Assert.False(closing.Visible)
+        Assert.Contains("Version 9901011", File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FENVELIX.log")).Last())
         closing.Dispose()
     End Sub
 
