@@ -68,9 +68,6 @@ Module TemplatePreivew
         Dim strFileName, strFileDesc As String
         Dim strFileList(-1) As String
         Dim k As Integer = -1
-        ' The list starts with one slot, so with no match or a load error the result has length 1
-        ' holding Nothing.
-        ReDim Preserve strFileList(0)
 
         Try
             xdTempPreview.Load(oDM.XML & GlobalConst.C_SEPARATE_DIR & GlobalConst.C_FILE_TEMPLATE_PREVIEW)
@@ -88,8 +85,8 @@ Module TemplatePreivew
                         strFileName = xeInfo.GetAttribute("NAME").ToString
                         strFileDesc = xeInfo.GetAttribute("DESC").ToString
 
-                        ' The first entry fills the slot made above; each later one grows the
-                        ' array by one.
+                        ' Each entry grows the array by one, so with no match or a load error
+                        ' the result is empty.
                         k = k + 1
                         ReDim Preserve strFileList(k)
 

@@ -89,8 +89,8 @@ ErrorHandle:
                 sPayReason = "<거주자의 자산 해외매각>"
             Case 22 '비거주자의 국내직접투자
                 sPayReason = "<비거주자의 국내직접투자>"
-            Case 23 '거주자의 해외간접투자
-                sPayReason = "<거주자의 해외간접투자>"
+            Case 23 '비거주자의 국내간접투자
+                sPayReason = "<비거주자의 국내간접투자>"
             Case 24  '비거주자의 국내증권발행
                 sPayReason = "<비거주자의 국내증권발행>"
 

@@ -34,7 +34,7 @@ Partial Public Class ucRemittance
             ErrorList.AddRange(ErrorList_CrossChk)
         End If
 
-        CType(ParentForm, frmUserInterfaceForm).ucFooter.Clear()
+        If TypeOf (ParentForm) Is frmUserInterfaceForm Then CType(ParentForm, frmUserInterfaceForm).ucFooter.Clear()
         ' True only when both the field checks and the cross-checks found nothing.
         If ErrorList.Count > 0 Then
             If TypeOf (ParentForm) Is frmUserInterfaceForm Then
@@ -43,8 +43,10 @@ Partial Public Class ucRemittance
             End If
             returnvalue = False
         Else
-            CType(ParentForm, frmUserInterfaceForm).ucFooter.Clear()
-            CType(ParentForm, frmUserInterfaceForm).ucFooter.Visible = False
+            If TypeOf (ParentForm) Is frmUserInterfaceForm Then
+                CType(ParentForm, frmUserInterfaceForm).ucFooter.Clear()
+                CType(ParentForm, frmUserInterfaceForm).ucFooter.Visible = False
+            End If
             returnvalue = True
         End If
         Return returnvalue

@@ -541,10 +541,11 @@ Partial Public Class ucRemittance
         If buffer.Length < byteCount Then
             Return sjisEnc.GetString(buffer)
         Else
-            ' If byteCount lands between the two bytes of a Hangul character, the half byte left
-            ' at the end decodes as a replacement character. Example: "홍길" cut at 3 bytes keeps
-            ' "홍" plus one stray byte.
-            Return sjisEnc.GetString(buffer, 0, byteCount)
+            ' If byteCount lands between the two bytes of a Hangul character, that character is
+            ' left out. Example: "홍길" cut at 3 bytes keeps "홍".
+            Dim cut As String = sjisEnc.GetString(buffer, 0, byteCount)
+            If Not sjisEnc.GetString(buffer).StartsWith(cut, StringComparison.Ordinal) Then cut = cut.Remove(cut.Length - 1)
+            Return cut
         End If
     End Function
 

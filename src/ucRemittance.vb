@@ -150,8 +150,8 @@ Partial Public Class ucRemittance
         ' every control.
         ALLItem_Enable(False)
         ' A non-empty SaveDir becomes the data path; otherwise the path is built from the title
-        ' plus the save extension.
-        If Not String.IsNullOrEmpty(CType(MyTopForm, frmUserInterfaceForm).SaveDir) Then
+        ' plus the save extension, or from the form name outside a frmUserInterfaceForm.
+        If TypeOf MyTopForm Is frmUserInterfaceForm AndAlso Not String.IsNullOrEmpty(CType(MyTopForm, frmUserInterfaceForm).SaveDir) Then
             If TypeOf MyTopForm Is frmUserInterfaceForm Then
                 DataFilePath = CType(MyTopForm, frmUserInterfaceForm).SaveDir
             End If
@@ -165,7 +165,6 @@ Partial Public Class ucRemittance
                 CType(MyTopForm, frmUserInterfaceForm).tsslBottom.Text = DataFilePath
             Else
                 DataFilePath = _FormName & GlobalConst.C_EXT_SAV
-                CType(MyTopForm, frmUserInterfaceForm).tsslBottom.Text = DataFilePath
             End If
         End If
 
@@ -212,6 +211,7 @@ Partial Public Class ucRemittance
         XmlLoadProcesser._DataFilePath = DataFilePath
         ' The name passed here is the filtered one built above, not the raw status-bar text.
         If XmlLoadProcesser.SaveXmlData(Nothing, _fileName) Then
+            ReturnedValue = True
             If Not String.IsNullOrEmpty(XmlLoadProcesser._DataFilePath) Then
                 If TypeOf MyTopForm Is frmUserInterfaceForm Then
                     ' Shows the directory and the file name without its extension, e.g.
@@ -224,8 +224,6 @@ Partial Public Class ucRemittance
             End If
         End If
 
-        ' Set to True whether or not SaveXmlData succeeded.
-        ReturnedValue = True
         Return ReturnedValue
     End Function
 

@@ -14,6 +14,13 @@ Public Class ErrorCheckTests
             Assert.Equal({"M6", "M44", "M10", "M18"}, Listed(form))
             Assert.False(form.OnErrorCheck())
         End Using
+
+        Dim hosted As New ucRemittance
+        Using host As New Form
+            host.Controls.Add(hosted)
+            host.Show()
+            Assert.False(hosted.OnErrorCheck())
+        End Using
     End Sub
 
     <Fact>

@@ -103,5 +103,15 @@ Public Class SaveOpenClearTests
             Assert.False(form.txtBeneName1.Enabled Or form.curExAmount.Enabled)
             Assert.Equal("해외송금신청서.sav", form.DataFilePath)
         End Using
+
+        Dim hosted As New ucRemittance
+        Using host As New Form
+            host.Controls.Add(hosted)
+            host.Show()
+            Dim cleared As Boolean = False
+            Answering(Sub() cleared = hosted.OnClear(), "Yes")
+            Assert.True(cleared)
+            Assert.Equal("ucRemittance.sav", hosted.DataFilePath)
+        End Using
     End Sub
 End Class

@@ -79,7 +79,8 @@ Public Class StartTests
             Assert.True(form.curExAmount.Enabled AndAlso form.curWonAmount.Enabled)
             Assert.Equal(Color.LightGreen, form.curExAmount.BackColor)
             Assert.Equal(2, form.curExAmount.DecimalLength)
-            TypeKeys(FindAll(Of TextBox)(form.curWonAmount).Single(), "7")
+            TypeKeys(FindAll(Of TextBox)(form.curWonAmount).Single(), "75")
+            Assert.Equal("75", form.curWonAmount.Text)
             Dim foreign As TextBox = FindAll(Of TextBox)(form.curExAmount).Single()
             TypeKeys(foreign, "15a0.0")
             Assert.Equal("1500", foreign.Text)
@@ -149,6 +150,7 @@ Public Class StartTests
                                                        CType(dialog, CDlgSubSeach).OK_Button.PerformClick()
                                                    End Sub
             Assert.Equal("해상화물운임", SearchReason(form, New Action(Of Form)(Sub(search) ClickRow(CType(search, frmSearch).lvPayReason2, 2)), pickSecondRow))
+            Assert.Equal("외국인 CB,BW 전환주식 회수", SearchReason(form, New Action(Of Form)(Sub(search) ClickRow(CType(search, frmSearch).lvPayReason2, 23)), pickSecondRow))
         End Using
     End Sub
 
