@@ -109,26 +109,24 @@ Partial Public Class ucRemittance
         MyDefineCheckList = New Hashtable(250)
         Dim MyPair As New Fenvelix.VisUserInterfaceForm.PairCollection(Of String, String)
 
-        ' Attribute names come from the enum members at ordinals 0, 11 and 12, so reordering
-        ' either enum silently changes the keys stored here.
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 0), System.Enum.GetName(GetType(CInputType.InputModeAttrName), 20))
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 11), "Y")
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 12), "60")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.ITEM_INPUT_MODE), System.Enum.GetName(GetType(CInputType.InputModeAttrName), CInputType.InputModeAttrName.ANY_CHAR))
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.LENGTH_CHECK), "Y")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.MAX_BYTE_LENGTH), "60")
         ' Hashtable.Add throws on a duplicate key, so each item ID may be registered only once.
         MyDefineCheckList.Add("M10", MyPair)
 
         ' A new collection per item keeps each item's settings separate from the one already
         ' stored in the table.
         MyPair = New Fenvelix.VisUserInterfaceForm.PairCollection(Of String, String)
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 0), System.Enum.GetName(GetType(CInputType.InputModeAttrName), 20))
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 11), "Y")
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 12), "50")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.ITEM_INPUT_MODE), System.Enum.GetName(GetType(CInputType.InputModeAttrName), CInputType.InputModeAttrName.ANY_CHAR))
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.LENGTH_CHECK), "Y")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.MAX_BYTE_LENGTH), "50")
         MyDefineCheckList.Add("M18", MyPair)
 
         MyPair = New Fenvelix.VisUserInterfaceForm.PairCollection(Of String, String)
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 0), System.Enum.GetName(GetType(CInputType.InputModeAttrName), 20))
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 11), "Y")
-        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), 12), "35")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.ITEM_INPUT_MODE), System.Enum.GetName(GetType(CInputType.InputModeAttrName), CInputType.InputModeAttrName.ANY_CHAR))
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.LENGTH_CHECK), "Y")
+        MyPair.Add(System.Enum.GetName(GetType(CInputType.CheckItemAttrName), CInputType.CheckItemAttrName.MAX_BYTE_LENGTH), "35")
         MyDefineCheckList.Add("M44", MyPair)
 
         Return MyDefineCheckList

@@ -30,7 +30,7 @@ Namespace VisUserInterfaceForm
         End Enum
 
         ''' <summary>
-        ''' 점검 항목의 속성 이름. OnInitCheck가 값(0, 11, 12)으로 이름을 읽는다.
+        ''' 점검 항목의 속성 이름. OnInitCheck와 CinputCheckCommon.DoCheck가 멤버의 이름을 키로 쓴다.
         ''' </summary>
         Public Enum CheckItemAttrName
             ITEM_INPUT_MODE = 0
@@ -39,7 +39,7 @@ Namespace VisUserInterfaceForm
         End Enum
 
         ''' <summary>
-        ''' 점검 항목의 입력 모드. 20은 모든 문자를 받는다.
+        ''' 점검 항목의 입력 모드. ANY_CHAR는 모든 문자를 받는다.
         ''' </summary>
         Public Enum InputModeAttrName
             ANY_CHAR = 20
