@@ -188,11 +188,7 @@ Partial Public Class ucRemittance
 
     Public Function OnOpen() As Boolean Implements ITopToolBar.OnOpen
         Dim returnvalue As Boolean
-        Dim openFile As New OpenFileDialog
         returnvalue = False
-        openFile.Filter = C_STRING_FILTER_READONLY
-        openFile.InitialDirectory = OpenFolderPath
-        openFile.Title = "열기"
         Try
             Dim ParentForm As Form = Me.ParentForm
             ' Opening is handed to the main MDI form using OpenFolderPath. This function returns
@@ -202,7 +198,6 @@ Partial Public Class ucRemittance
         Catch exp As Exception
             Throw exp
         End Try
-        openFile = Nothing
         Return returnvalue
     End Function
 
@@ -215,14 +210,11 @@ Partial Public Class ucRemittance
     End Function
     Private Function PrintReview(Optional ByVal isPreview As Boolean = False) As Boolean
         Dim returnvalue As Boolean = False
-        Dim tspentime As New Stopwatch
         Dim file As FileControl = New FileControl()
         Dim dm As DirectoryManager = New DirectoryManager()
-        tspentime.Start()
 
         dm.ProgramName = Application.ProductName
         Dim strFileName As String
-        Dim StdOut As String
         Dim DefaultPrinter As New PrinterSettings
         ' Validation errors do not block printing. The user may go on. No is the default button,
         ' so pressing Enter cancels.
@@ -249,7 +241,6 @@ Partial Public Class ucRemittance
 
         Dim _ChildDoPrintAddDataForPrint01 As New List(Of IUIFormStandard.MyDataAddFileSaveCallBack)
         _ChildDoPrintAddDataForPrint01.Add(AddressOf DoPrintAddDataForPrint01)
-        Const DS As String = "\"
 
         ' Builds a 17-digit yyyyMMddHHmmssfff name. The padding keeps every part fixed width, so
         ' month 3 becomes "03" and millisecond 42 becomes "042".
@@ -262,16 +253,11 @@ Partial Public Class ucRemittance
         strFileName = strFileName & Date.Now.Second.ToString.PadLeft(2, "0")
         strFileName = strFileName & Date.Now.Millisecond.ToString.PadLeft(3, "0")
 
-        strFileName = dm.TEMP & DS & strFileName & ".xml"
+        strFileName = dm.TEMP & C_SEPARATE_DIR & strFileName & ".xml"
         file.CreateDirectory(dm.TEMP)
         ' TEMP is emptied before the XML is saved, so the file written next is the only one in it.
         ' The directory is created first so the delete has a folder to work on.
-        file.DeleteFile(dm.TEMP & DS & "*.*")
-
-        Dim ts As TimeSpan = tspentime.Elapsed
-        Dim elapsedTime As String = String.Format("{0:00}:{1:00}:{2:00}.{3:00}", ts.Hours, ts.Minutes, ts.Seconds, ts.Milliseconds / 10)
-        tspentime.Stop()
-        tspentime = Nothing
+        file.DeleteFile(dm.TEMP & C_SEPARATE_DIR & "*.*")
 
         ' The callback adds the print-only meta values, such as the amount with currency and the
         ' send method, to the saved XML.
@@ -563,13 +549,12 @@ Partial Public Class ucRemittance
 
         Dim dm As DirectoryManager = New DirectoryManager
         dm.ProgramName = Application.ProductName
-        Dim myComboItems As New List(Of CComboItem)
-        Dim myComboItems1 As New List(Of CComboItem)
+        Dim myComboItems As List(Of CComboItem)
 
-        listCurrency = XmlLoadProcesser.LoadXmlSection(dm.CONFIG & "\" & C_FILE_CODEDATA, "CURRENCY", _
+        listCurrency = XmlLoadProcesser.LoadXmlSection(dm.CONFIG & C_SEPARATE_DIR & C_FILE_CODEDATA, "CURRENCY", _
                                                                        New String() {"DECIMAL", "ALIGN"})
 
-        listCurrency1 = XmlLoadProcesser.LoadXmlSection(dm.CONFIG & "\" & C_FILE_CODEDATA, "CURRENCY_CODE_REMITTANCE", _
+        listCurrency1 = XmlLoadProcesser.LoadXmlSection(dm.CONFIG & C_SEPARATE_DIR & C_FILE_CODEDATA, "CURRENCY_CODE_REMITTANCE", _
                                                                                 New String() {"TEXT", "VALUE"})
 
         myComboItems = CComboItem.MakeComboData(listCurrency1, vbNullString, vbNullString, "TEXT", "VALUE")
@@ -598,7 +583,6 @@ Partial Public Class ucRemittance
 
         Call ALLItem_Enable(False)
 
-        Dim ParentForm As Form = Me.ParentForm
         dm = Nothing
 
     End Sub
