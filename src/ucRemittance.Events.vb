@@ -55,19 +55,19 @@ Partial Public Class ucRemittance
 
     End Sub
     '--------------------------------------------------------------
-    Function FindDecimalFomat01(c1 As ComboBox, d1 As VisUserInterfaceForm.PairCollection(Of String, VisUserInterfaceForm.PairCollection(Of String, String)),
-                                d As PairCollection(Of String, PairCollection(Of String, String))) _
+    Function FindDecimalFomat01(currencyCombo As ComboBox, comboCurrencies As VisUserInterfaceForm.PairCollection(Of String, VisUserInterfaceForm.PairCollection(Of String, String)),
+                                currencyDecimals As PairCollection(Of String, PairCollection(Of String, String))) _
                                                 As KeyValuePair(Of String, PairCollection(Of String, String))
         Dim curCode As String = ""
-        If TypeOf c1.SelectedValue Is VisUserInterfaceForm.CComboItem Then
-            If CType(c1.SelectedValue, VisUserInterfaceForm.CComboItem).TEXT <> "" Then
-                ' d1 is indexed by the combo's SelectedIndex, so d1 must list currencies in the
-                ' same order as the combo items.
-                curCode = d1.Item(c1.SelectedIndex).Key
+        If TypeOf currencyCombo.SelectedValue Is VisUserInterfaceForm.CComboItem Then
+            If CType(currencyCombo.SelectedValue, VisUserInterfaceForm.CComboItem).TEXT <> "" Then
+                ' comboCurrencies is indexed by the combo's SelectedIndex, so it must list currencies
+                ' in the same order as the combo items.
+                curCode = comboCurrencies.Item(currencyCombo.SelectedIndex).Key
             End If
-        ElseIf TypeOf c1.SelectedValue Is String Then
-            If CType(c1.SelectedValue, String) <> "" Then
-                curCode = d1.Item(c1.SelectedIndex).Key
+        ElseIf TypeOf currencyCombo.SelectedValue Is String Then
+            If CType(currencyCombo.SelectedValue, String) <> "" Then
+                curCode = comboCurrencies.Item(currencyCombo.SelectedIndex).Key
             End If
         End If
         If curCode = "" Then
@@ -75,8 +75,8 @@ Partial Public Class ucRemittance
             ' test Key, not Value, which is also Nothing here.
             Return New KeyValuePair(Of String, PairCollection(Of String, String))()
         End If
-        If d.FindByKey(curCode).Count > 0 Then
-            Return d.FindByKey(curCode)(0)
+        If currencyDecimals.FindByKey(curCode).Count > 0 Then
+            Return currencyDecimals.FindByKey(curCode)(0)
         Else
             Return New KeyValuePair(Of String, PairCollection(Of String, String))()
         End If
@@ -88,7 +88,6 @@ Partial Public Class ucRemittance
     End Sub
     '--------------------------------------------------------------
     Sub chgFrm()
-        Dim onoff As Integer = 0
         Dim cust As CustInfo = GetCustinfo()
         If Not IsNothing(cust) Then
             txtSendEName.Text = cust.ENGNAME.Trim
@@ -535,16 +534,16 @@ Partial Public Class ucRemittance
         Return Encoding.GetEncoding(949).GetBytes(targetText).Length
     End Function
     Private Function LeftCutHangul(ByVal src As String, ByVal byteCount As Integer) As String
-        Dim sjisEnc As Encoding = Encoding.GetEncoding(949)
-        Dim buffer() As Byte = sjisEnc.GetBytes(src)
+        Dim koreanEncoding As Encoding = Encoding.GetEncoding(949)
+        Dim buffer() As Byte = koreanEncoding.GetBytes(src)
 
         If buffer.Length < byteCount Then
-            Return sjisEnc.GetString(buffer)
+            Return koreanEncoding.GetString(buffer)
         Else
             ' If byteCount lands between the two bytes of a Hangul character, that character is
             ' left out. Example: "홍길" cut at 3 bytes keeps "홍".
-            Dim cut As String = sjisEnc.GetString(buffer, 0, byteCount)
-            If Not sjisEnc.GetString(buffer).StartsWith(cut, StringComparison.Ordinal) Then cut = cut.Remove(cut.Length - 1)
+            Dim cut As String = koreanEncoding.GetString(buffer, 0, byteCount)
+            If Not koreanEncoding.GetString(buffer).StartsWith(cut, StringComparison.Ordinal) Then cut = cut.Remove(cut.Length - 1)
             Return cut
         End If
     End Function
