@@ -3,15 +3,15 @@ Public Class frmSearch
     ''' The control that holds the payment-reason box. Every write finds "txtPayReason" by name,
     ''' searching all nested child controls.
     ''' </summary>
-    Dim frmMain As UserControl
+    Dim formControl As UserControl
 
     ''' <summary>
-    ''' Use this constructor. The parameterless one leaves frmMain as Nothing, and every list click
-    ''' would then fail.
+    ''' Use this constructor. The parameterless one leaves formControl as Nothing, and every list
+    ''' click would then fail.
     ''' </summary>
-    Public Sub New(ByVal frmMain As UserControl)
+    Public Sub New(ByVal formControl As UserControl)
         InitializeComponent()
-        Me.frmMain = frmMain
+        Me.formControl = formControl
     End Sub
 
     Private Sub CtrlReason(ByRef sReason As String)
@@ -20,8 +20,8 @@ Public Class frmSearch
         ' stays open because Me.Close is never reached.
         On Error GoTo ErrorHandle
 
-        If frmMain.Controls.Find("txtPayReason", True).Length > 0 Then
-            DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Text = sReason
+        If formControl.Controls.Find("txtPayReason", True).Length > 0 Then
+            DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Text = sReason
         End If
 
         Me.Close()
@@ -40,7 +40,7 @@ ErrorHandle:
 
         ' Each case sets the category label. That label is shown in the sub-dialog, where the
         ' detailed reason is picked.
-        Select Case CStr(idx)
+        Select Case idx
 
             '-----관련규정이 명확하지않을시에는 직접입력--------------
             Case 0 '증여, 개인송금
@@ -104,11 +104,11 @@ ErrorHandle:
             Case 27 '직접입력
                 sPayReason = Nothing
 
-                If frmMain.Controls.Find("txtPayReason", True).Length > 0 Then
+                If formControl.Controls.Find("txtPayReason", True).Length > 0 Then
 
-                    DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Enabled = True
-                    DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Text = ""
-                    DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Focus()
+                    DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Enabled = True
+                    DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Text = ""
+                    DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Focus()
                     Me.Close()
                 End If
 
@@ -123,10 +123,10 @@ ErrorHandle:
         ' SelectText is used only when the sub-dialog returns OK with a row chosen. Otherwise the
         ' box keeps its text and this dialog stays open.
         If ReasonDlg.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Not IsNothing(ReasonDlg.SelectText) Then
-            If frmMain.Controls.Find("txtPayReason", True).Length > 0 Then
-                DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Enabled = True
-                DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Text = ReasonDlg.SelectText
-                DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Focus()
+            If formControl.Controls.Find("txtPayReason", True).Length > 0 Then
+                DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Enabled = True
+                DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Text = ReasonDlg.SelectText
+                DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Focus()
                 Me.Close()
             End If
 
@@ -204,29 +204,27 @@ ErrorHandle:
 
     Private Sub lvPayReason1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvPayReason1.Click
 
-        Dim pos As Object
+        Dim pos As Integer
         Dim strItem As String
-        Dim sIndex As String
 
         ' Items look like "1.  국내이체거래". The number prefix up to the dot is stripped.
         pos = InStr(lvPayReason1.SelectedItems(0).Text, ".")
-        sIndex = CStr(lvPayReason1.SelectedItems(0).Index)
 
         strItem = ""
 
         ' With the dot at position 2, Mid starts at 4 and takes Len - 3 characters. This keeps one
         ' leading space, which Trim removes. If there is no dot, or the dot is first, the whole
         ' text is used.
-        If CInt(pos) > 1 Then
-            strItem = Mid(lvPayReason1.SelectedItems(0).Text, CInt(pos) + 2, Len(lvPayReason1.SelectedItems(0).Text) - (CInt(pos) + 1))
+        If pos > 1 Then
+            strItem = Mid(lvPayReason1.SelectedItems(0).Text, pos + 2, Len(lvPayReason1.SelectedItems(0).Text) - (pos + 1))
         Else
             strItem = lvPayReason1.SelectedItems(0).Text
         End If
 
         ' Unlike the second list, this writes the category text directly. It opens no sub-dialog
         ' and does not enable the box.
-        If frmMain.Controls.Find("txtPayReason", True).Length > 0 Then
-            DirectCast(frmMain.Controls.Find("txtPayReason", True)(0), TextBox).Text = Trim(strItem)
+        If formControl.Controls.Find("txtPayReason", True).Length > 0 Then
+            DirectCast(formControl.Controls.Find("txtPayReason", True)(0), TextBox).Text = Trim(strItem)
         End If
 
         Me.Close()
