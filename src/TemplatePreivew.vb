@@ -1,6 +1,6 @@
 Imports System.Drawing.Printing
 Imports System.Xml
-Imports VisUserInterfaceForm
+Imports FENVELIX.VisUserInterfaceForm
 Module TemplatePreivew
     Private oDM As DirectoryManager
     Private TemplatePreivewFile As FileControl
@@ -65,7 +65,7 @@ Module TemplatePreivew
     Private Function LoadPreviewTemplate(ByVal FormName As String) As String()
         Dim xdTempPreview As New XmlDocument
         Dim xnlTempFileList As XmlNodeList
-        Dim strFileName, strFileDesc As String
+        Dim strFileName As String
         Dim strFileList(-1) As String
         Dim k As Integer = -1
 
@@ -82,8 +82,7 @@ Module TemplatePreivew
                     ' A non-element child such as a comment fails this cast; the Catch reports it
                     ' and the paths gathered so far are returned.
                     For Each xeInfo As XmlElement In xnlTempFileList(i)
-                        strFileName = xeInfo.GetAttribute("NAME").ToString
-                        strFileDesc = xeInfo.GetAttribute("DESC").ToString
+                        strFileName = xeInfo.GetAttribute("NAME")
 
                         ' Each entry grows the array by one, so with no match or a load error
                         ' the result is empty.
