@@ -150,9 +150,7 @@ Partial Public Class ucRemittance
         ' A non-empty SaveDir becomes the data path; otherwise the path is built from the title
         ' plus the save extension, or from the form name outside a frmUserInterfaceForm.
         If TypeOf MyTopForm Is frmUserInterfaceForm AndAlso Not String.IsNullOrEmpty(CType(MyTopForm, frmUserInterfaceForm).SaveDir) Then
-            If TypeOf MyTopForm Is frmUserInterfaceForm Then
-                DataFilePath = CType(MyTopForm, frmUserInterfaceForm).SaveDir
-            End If
+            DataFilePath = CType(MyTopForm, frmUserInterfaceForm).SaveDir
 
         Else
             If TypeOf MyTopForm Is frmUserInterfaceForm Then
