@@ -52,6 +52,19 @@ Public Class SaveOpenClearTests
             Assert.Empty(Answering(Sub() Toolbar(form, "저장")))
             Assert.Contains("JOHN SMITH", IO.File.ReadAllText(file))
         End Using
+
+        Dim missingFolder As String = Path.Combine(folder, "nodir")
+        Using main As frmMDIMain = StartProgram(Path.Combine(missingFolder, "x.sav"))
+            Dim form As ucRemittance = Remittance(main)
+            Fill(form)
+            Dim saved As Boolean = True
+            Assert.Contains("파일을 저장할 수 없습니다.", Answering(Sub() saved = form.OnSave(), "OK").Single())
+            Assert.False(saved)
+            Assert.False(Directory.Exists(missingFolder))
+            Assert.Equal("해외송금신청서", Window(form).tsslBottom.Text)
+            Assert.Equal(Path.Combine(missingFolder, "x.sav"), form.DataFilePath)
+            Assert.Equal("JOHN SMITH", form.txtBeneName1.Text)
+        End Using
     End Sub
 
     <Fact>
@@ -73,11 +86,15 @@ Public Class SaveOpenClearTests
     Public Sub AnotherFormsFileOrAMissingFileIsNotOpened()
         Dim other As String = Path.Combine(folder, "other.sav")
         CXmlLoadProcessor01.SaveXMLDataFile(other, "ucOtherForm", "1905071", New List(Of PairCollection(Of String, String)), Nothing)
+        Dim notXml As String = Path.Combine(folder, "notxml.sav")
+        IO.File.WriteAllText(notXml, "not a form")
         Using main As frmMDIMain = StartProgram()
             Dim form As ucRemittance = Remittance(main)
-            Assert.Contains("이 양식의 문서가 아닙니다.", Answering(Sub() Toolbar(form, "열기"), other, "OK").Single())
-            Application.DoEvents()
-            Assert.Same(form, Remittance(main))
+            For Each file As String In {other, notXml}
+                Assert.Contains("이 양식의 문서가 아닙니다.", Answering(Sub() Toolbar(form, "열기"), file, "OK").Single())
+                Application.DoEvents()
+                Assert.Same(form, Remittance(main))
+            Next
             Dim loaded As CXml_META_VALUE = New CXml_META_VALUE
             Answering(Sub() loaded = form.LoadXMLData(Path.Combine(folder, "none.sav")), "OK")
             Assert.Null(loaded)

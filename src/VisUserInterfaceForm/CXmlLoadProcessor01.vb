@@ -65,7 +65,7 @@ Namespace VisUserInterfaceForm
         End Sub
 
         ''' <summary>
-        ''' 경로가 전체 경로가 아니면 fileName을 제안하는 저장 대화상자를 띄우고, 전체 경로면 그 파일에 바로 저장한다. 취소하면 False.
+        ''' 경로가 전체 경로가 아니면 fileName을 제안하는 저장 대화상자를 띄우고, 전체 경로면 그 파일에 바로 저장한다. 취소하거나 쓸 수 없으면 False.
         ''' </summary>
         Public Function SaveXmlData(ByVal owner As IWin32Window, ByVal fileName As String) As Boolean
             Dim targetPath As String = _DataFilePath
@@ -77,7 +77,12 @@ Namespace VisUserInterfaceForm
                     targetPath = dialog.FileName
                 End Using
             End If
-            SaveXMLDataFile(targetPath, _FormName, _Version, _XMLSaveData.MetaValues, Nothing)
+            Try
+                SaveXMLDataFile(targetPath, _FormName, _Version, _XMLSaveData.MetaValues, Nothing)
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+                MessageBox.Show("파일을 저장할 수 없습니다." & vbCrLf & vbCrLf & targetPath & vbCrLf & ex.Message, "확인", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End Try
             _DataFilePath = targetPath
             Return True
         End Function
@@ -112,11 +117,15 @@ Namespace VisUserInterfaceForm
 
         ''' <summary>
         ''' 저장한 값을 컨트롤에 다시 넣는다. 선택 버튼, 체크박스와 통화를 먼저 넣고 (chgFrm과 통화 변경이 칸을 비우므로) 나머지를 넣는다.
-        ''' 파일이 없거나 다른 양식의 문서면 Nothing.
+        ''' 파일이 없거나 XML이 아니거나 다른 양식의 문서면 Nothing.
         ''' </summary>
         Public Function LoadXMLData(ByVal filePath As String, ByVal control As Control, ByVal formName As String, ByVal version As String) As CXml_META_VALUE
             Dim doc As New XmlDocument
-            If File.Exists(filePath) Then doc.Load(filePath)
+            Try
+                If File.Exists(filePath) Then doc.Load(filePath)
+            Catch ex As XmlException
+                doc.RemoveAll()
+            End Try
             If doc.DocumentElement Is Nothing OrElse doc.DocumentElement.GetAttribute("FORM") <> formName Then
                 MessageBox.Show("이 양식의 문서가 아닙니다." & vbCrLf & vbCrLf & filePath, "확인", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return Nothing
